@@ -1,0 +1,12 @@
+Namespace My
+
+    Friend Module MySettingsProperty
+
+        Friend ReadOnly Property Settings() As MySettings
+            Get
+                Return MySettings.Default
+            End Get
+        End Property
+
+    End Module
+End Namespace
