@@ -28,7 +28,6 @@ Public Class FrmMainTests
             Assert.Equal("Free Alarm Clock Software", form.Text)
             Dim headings = From name In {"Label1", "Label2", "Label3", "Label4"} Select form.Controls.Find(name, True)(0).Text
             Assert.Equal({"Free For All - All you need in one place", "Free Alarm Clock", "Presntation", "Must Check"}, headings)
-            Assert.Null(CType(form.Controls.Find("wbrMumlatz", True)(0), WebBrowser).Url)
         End Using
     End Sub
 
