@@ -23,6 +23,8 @@ Public Class frmMain
         On Error Resume Next
         srReadContent = New IO.StreamReader(wcClient.OpenRead(sUrl))
         sContent = srReadContent.ReadToEnd()
+        srReadContent.Close()
+        wcClient.Dispose()
         ' The whole downloaded text is used as the address.
         wbrMumlatz.Navigate(sContent)
     End Sub
